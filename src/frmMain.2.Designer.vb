@@ -1,0 +1,54 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tlpScore As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblScoreL As System.Windows.Forms.Label
+    Friend WithEvents lblScoreR As System.Windows.Forms.Label
+    Friend WithEvents btnR1 As System.Windows.Forms.Button
+    Friend WithEvents txtNameL As System.Windows.Forms.TextBox
+    Friend WithEvents tlpPlusMinusR As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnResetScore As System.Windows.Forms.Button
+    Friend WithEvents btnR6 As System.Windows.Forms.Button
+    Friend WithEvents btnR5 As System.Windows.Forms.Button
+    Friend WithEvents btnR4 As System.Windows.Forms.Button
+    Friend WithEvents btnR7 As System.Windows.Forms.Button
+    Friend WithEvents tlpPlusMinusL As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnL7 As System.Windows.Forms.Button
+    Friend WithEvents btnL6 As System.Windows.Forms.Button
+    Friend WithEvents btnL5 As System.Windows.Forms.Button
+    Friend WithEvents btnL4 As System.Windows.Forms.Button
+    Friend WithEvents btnL1 As System.Windows.Forms.Button
+    Friend WithEvents btnR2 As System.Windows.Forms.Button
+    Friend WithEvents btnL2 As System.Windows.Forms.Button
+    Friend WithEvents pnlSign As System.Windows.Forms.Panel
+    Friend WithEvents rbMinus As System.Windows.Forms.RadioButton
+    Friend WithEvents rbPlus As System.Windows.Forms.RadioButton
+    Friend WithEvents btnStartStop As System.Windows.Forms.Button
+    Friend WithEvents tmrMain As System.Windows.Forms.Timer
+    Friend WithEvents tlpTop As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents nudBasicTimeMin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudOverTimeMin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gbTime As System.Windows.Forms.GroupBox
+    Friend WithEvents nudWaitingTimeMin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rbWaitingTime As System.Windows.Forms.RadioButton
+    Friend WithEvents rbOverTime As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBasicTime As System.Windows.Forms.RadioButton
+    Friend WithEvents rbToActionTime As System.Windows.Forms.RadioButton
+    Friend WithEvents lblTime As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnEnd As System.Windows.Forms.Button
+    Friend WithEvents lblTypeTime As System.Windows.Forms.Label
+    Friend WithEvents tmrWaitingL As System.Windows.Forms.Timer
+    Friend WithEvents tmrWaitingR As System.Windows.Forms.Timer
+    Friend WithEvents chkWaitingTimeL As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWaitingTimeR As System.Windows.Forms.CheckBox
+    Friend WithEvents txtNameR As System.Windows.Forms.TextBox
+    Friend WithEvents tlpMain As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnExit As System.Windows.Forms.Button
+    Friend WithEvents btnScoreBoard As System.Windows.Forms.Button
+    Friend WithEvents tmrBlink As System.Windows.Forms.Timer
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents lblStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblBasicTimeMin As System.Windows.Forms.Label
+    Friend WithEvents nudBasicTimeSec As System.Windows.Forms.NumericUpDown
+End Class

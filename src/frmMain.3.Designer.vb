@@ -1,0 +1,55 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblBasicTimeSec As System.Windows.Forms.Label
+    Friend WithEvents lblWaitingTimeMin As System.Windows.Forms.Label
+    Friend WithEvents lblOverTimeMin As System.Windows.Forms.Label
+    Friend WithEvents nudOverTimeSec As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblOverTimeSec As System.Windows.Forms.Label
+    Friend WithEvents nudWaitingTimeSec As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblWaitingTimeSec As System.Windows.Forms.Label
+    Friend WithEvents btnResetTime As System.Windows.Forms.Button
+    Friend WithEvents tlpCategory As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents pnlCategory As System.Windows.Forms.Panel
+    Friend WithEvents rbFemale As System.Windows.Forms.RadioButton
+    Friend WithEvents rbMale As System.Windows.Forms.RadioButton
+    Friend WithEvents tlpWeight As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents nudWeight As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblKg As System.Windows.Forms.Label
+    Friend WithEvents pnlOverTo As System.Windows.Forms.Panel
+    Friend WithEvents rbWeightTo As System.Windows.Forms.RadioButton
+    Friend WithEvents rbWeightOver As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlSex As System.Windows.Forms.Panel
+    Friend WithEvents pnlWeight As System.Windows.Forms.Panel
+    Friend WithEvents pnlYears As System.Windows.Forms.Panel
+    Friend WithEvents tlpYears As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents nudYearsFrom As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudYearsTo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnBackColorL As System.Windows.Forms.Button
+    Friend WithEvents btnForeColorL As System.Windows.Forms.Button
+    Friend WithEvents btnForeColorR As System.Windows.Forms.Button
+    Friend WithEvents btnBackColorR As System.Windows.Forms.Button
+    Friend WithEvents cdColor As System.Windows.Forms.ColorDialog
+    Friend WithEvents btnDefColors As System.Windows.Forms.Button
+    Friend WithEvents chkVeterans As System.Windows.Forms.CheckBox
+    Friend WithEvents nudNumberTatamiL As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudNumberTatamiR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtCompletitionName As System.Windows.Forms.TextBox
+    Friend WithEvents tlpWarningsL As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents chkWarningL1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningL8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningL7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningL6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningL5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningL4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningL3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningL2 As System.Windows.Forms.CheckBox
+    Friend WithEvents tlpWarningsR As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents chkWarningR8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningR7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningR6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningR5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningR4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningR3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWarningR2 As System.Windows.Forms.CheckBox
+End Class
