@@ -141,8 +141,10 @@ Partial Public Class frmMain
         btnForeColorR.ForeColor = System.Drawing.Color.FromName("White")
         ' Each button's Tag is its settings key. The value is the signed ARGB integer as text, for
         ' example Red gives "-65536" (FFFF0000) and White gives "-1".
+        SetINI(btnBackColorT.Tag, btnBackColorT.BackColor.ToArgb.ToString)
         SetINI(btnBackColorL.Tag, btnBackColorL.BackColor.ToArgb.ToString)
         SetINI(btnBackColorR.Tag, btnBackColorR.BackColor.ToArgb.ToString)
+        SetINI(btnForeColorT.Tag, btnForeColorT.ForeColor.ToArgb.ToString)
         SetINI(btnForeColorL.Tag, btnForeColorL.ForeColor.ToArgb.ToString)
         SetINI(btnForeColorR.Tag, btnForeColorR.ForeColor.ToArgb.ToString)
         ' This runs last because it reads the colours back from the buttons just set above.
