@@ -10,6 +10,9 @@ Public Class BoutTests
         Assert.Equal("", Board.lblWarningL4.Text)
         Main.chkWarningL3.Checked = False
         Assert.Equal("", Board.lblWarningL3.Text)
+        Dim Lefts = {Board.lblWarningL1.Left, Board.lblWarningL2.Left, Board.lblWarningL3.Left, Board.lblWarningL4.Left,
+                     Board.lblWarningL5.Left, Board.lblWarningL6.Left, Board.lblWarningL7.Left, Board.lblWarningL8.Left}
+        Assert.Equal(Lefts.OrderBy(Function(x) x), Lefts)
     End Sub
 
     <Fact>

@@ -10,6 +10,8 @@ Public Class PointsTests
         Assert.Equal("5", Board.lblScoreL.Text)
         Assert.Equal("3+2", Board.lblHistoryL.Text)
         Assert.Equal("0", Main.lblScoreR.Text)
+        Dim Lefts = {Main.btnR1.Left, Main.btnR2.Left, Main.btnR3.Left, Main.btnR4.Left, Main.btnR5.Left, Main.btnR6.Left, Main.btnR7.Left}
+        Assert.Equal(Lefts.OrderBy(Function(x) x), Lefts)
     End Sub
 
     <Fact>
