@@ -26,21 +26,21 @@ Partial Public Class frmMain
         End Select
 
         If chkVeterans.Checked Then
-            sbText.Append(" ").Append(VETERANS)
+            sbText.Append(S1).Append(VETERANS)
         ElseIf nudYearsFrom.Value < 18 And nudYearsTo.Value < 18 Then
-            sbText.Append(" ")
+            sbText.Append(S1)
             sbText.Append(nudYearsFrom.Value.ToString)
             ' Equal bounds print a single age: 12 and 14 give "12—14", while 14 and 14 give "14".
             If nudYearsFrom.Value < nudYearsTo.Value Then
-                sbText.Append("—")
+                sbText.Append(EM_DASH)
                 sbText.Append(nudYearsTo.Value.ToString)
             End If
-            sbText.Append(" ").Append(YEARS)
+            sbText.Append(S1).Append(YEARS)
         End If
 
         ' A weight of 0 leaves the weight part out.
         If nudWeight.Value > 0 Then
-            sbText.Append(" ").Append(WEIGHT)
+            sbText.Append(S1).Append(WEIGHT)
             Select Case True
                 Case rbWeightTo.Checked : sbText.Append(S_DO_S)
                 Case rbWeightOver.Checked : sbText.Append(S_SV_S)
@@ -70,7 +70,7 @@ Partial Public Class frmMain
             If lblTime.Text.Length = 0 Then
                 Me.Text = "              " & msText
             Else
-                Me.Text = lblTime.Text & "  " & msText
+                Me.Text = lblTime.Text & S2 & msText
             End If
         Else
             Me.Text = msText
@@ -288,7 +288,7 @@ Partial Public Class frmMain
     Private Sub btnScoreBoard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScoreBoard.Click
         With frmScore
             If .Visible Then
-                .Hide() : btnScoreBoard.Text = "Электронное" & vbNewLine & "табло"
+                .Hide() : btnScoreBoard.Text = SCORE_BOARD
                 btnScoreBoard.BackgroundImage = Nothing
             Else
                 .lblTypeTime.Text = lblTypeTime.Text
@@ -326,7 +326,7 @@ Partial Public Class frmMain
         WaitingTime(miWaitingSecondsR, chkWaitingTimeR, frmScore.lblWaitingTimeR)
     End Sub
     Private Sub btnResetScore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetScore.Click
-        lblScoreL.Text = "0" : lblScoreR.Text = "0"
+        lblScoreL.Text = ZERO : lblScoreR.Text = ZERO
     End Sub
     Private Sub btnResetHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetHistory.Click
         lblHistoryL.Text = "" : lblHistoryR.Text = ""
@@ -365,7 +365,7 @@ Partial Public Class frmMain
                     If bTick Then
                         tmrMain.Enabled = False
                     Else
-                        iSeconds = nudBasicTimeMin.Value * 60 + nudBasicTimeSec.Value
+                        iSeconds = nudBasicTimeMin.Value * MIN_TO_SEC + nudBasicTimeSec.Value
                     End If
                     ' If the clock is already running, the first second comes off at once.
                     If tmrMain.Enabled Then iSeconds -= 1
@@ -373,7 +373,7 @@ Partial Public Class frmMain
                     If bTick Then
                         tmrMain.Enabled = False
                     Else
-                        iSeconds = nudOverTimeMin.Value * 60 + nudOverTimeSec.Value
+                        iSeconds = nudOverTimeMin.Value * MIN_TO_SEC + nudOverTimeSec.Value
                     End If
                     If tmrMain.Enabled Then iSeconds -= 1
                 Case rbWaitingTime.Checked
@@ -383,7 +383,7 @@ Partial Public Class frmMain
                         tmrMain.Enabled = False : Console.Beep(440, 2000)
                         btnEnd_Click(btnEnd, Nothing)
                     Else
-                        iSeconds = nudWaitingTimeMin.Value * 60 + nudWaitingTimeSec.Value
+                        iSeconds = nudWaitingTimeMin.Value * MIN_TO_SEC + nudWaitingTimeSec.Value
                     End If
                     If tmrMain.Enabled Then iSeconds -= 1
                 Case rbToActionTime.Checked
@@ -474,7 +474,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub WaitingTimeCheckedChanged(ByRef iWaitingSeconds As Integer, ByVal chkWaitingTime As CheckBox, ByVal lblWaitingTime As Label, ByVal tmrWaiting As Timer)
         If chkWaitingTime.Checked Then
-            iWaitingSeconds = nudWaitingTimeMin.Value * 60 + nudWaitingTimeSec.Value
+            iWaitingSeconds = nudWaitingTimeMin.Value * MIN_TO_SEC + nudWaitingTimeSec.Value
             ' Both statements belong to the single-line If. Unchecking raises CheckedChanged
             ' again, which runs the Else branch and disables the timer.
             If iWaitingSeconds = 0 Then chkWaitingTime.Checked = False : Return
@@ -529,7 +529,7 @@ Partial Public Class frmMain
     Private Function FileVersion() As String
         With My.Application.Info
             Return (String.Format("Версия файла {0}{1}{2}", .Version.ToString, _
-                              "   ", .Copyright))
+                              S3, .Copyright))
         End With
     End Function
 

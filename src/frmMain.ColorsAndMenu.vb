@@ -133,12 +133,12 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnDefColors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDefColors.Click
-        btnBackColorT.BackColor = System.Drawing.Color.FromName("Yellow")
-        btnBackColorL.BackColor = System.Drawing.Color.FromName("Silver")
-        btnBackColorR.BackColor = System.Drawing.Color.FromName("Gray")
-        btnForeColorT.ForeColor = System.Drawing.Color.FromName("ControlText")
-        btnForeColorL.ForeColor = System.Drawing.Color.FromName("Red")
-        btnForeColorR.ForeColor = System.Drawing.Color.FromName("White")
+        btnBackColorT.BackColor = System.Drawing.Color.FromName(BACK_COLOR_T_DEF)
+        btnBackColorL.BackColor = System.Drawing.Color.FromName(BACK_COLOR_L_DEF)
+        btnBackColorR.BackColor = System.Drawing.Color.FromName(BACK_COLOR_R_DEF)
+        btnForeColorT.ForeColor = System.Drawing.Color.FromName(FORE_COLOR_T_DEF)
+        btnForeColorL.ForeColor = System.Drawing.Color.FromName(FORE_COLOR_L_DEF)
+        btnForeColorR.ForeColor = System.Drawing.Color.FromName(FORE_COLOR_R_DEF)
         ' Each button's Tag is its settings key. The value is the signed ARGB integer as text, for
         ' example Red gives "-65536" (FFFF0000) and White gives "-1".
         SetINI(btnBackColorT.Tag, btnBackColorT.BackColor.ToArgb.ToString)

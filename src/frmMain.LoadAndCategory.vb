@@ -35,15 +35,15 @@ Partial Public Class frmMain
         lblStatus.Text = FileVersion()
 
         ' The settings path must be set before the colour buttons below read from it.
-        gffnINI = Application.StartupPath & "\IxvoVo.ini"
+        gffnINI = Application.StartupPath & B_S & IXVOVO_INI
 
-        ButtonBackColor(btnBackColorT, "Yellow")
-        ButtonBackColor(btnBackColorL, "Silver")
-        ButtonBackColor(btnBackColorR, "Gray")
+        ButtonBackColor(btnBackColorT, BACK_COLOR_T_DEF)
+        ButtonBackColor(btnBackColorL, BACK_COLOR_L_DEF)
+        ButtonBackColor(btnBackColorR, BACK_COLOR_R_DEF)
 
-        ButtonForeColor(btnForeColorT, "ControlText")
-        ButtonForeColor(btnForeColorL, "Red")
-        ButtonForeColor(btnForeColorR, "White")
+        ButtonForeColor(btnForeColorT, FORE_COLOR_T_DEF)
+        ButtonForeColor(btnForeColorL, FORE_COLOR_L_DEF)
+        ButtonForeColor(btnForeColorR, FORE_COLOR_R_DEF)
 
         ScoreColor()
         ' Start-up runs the same reset as pressing End. The handler must therefore accept Nothing

@@ -6,7 +6,7 @@ Public Class frmScore
         ' Return the main window's board button to its plain two-line text once the board is
         ' closed.
         frmMain.btnScoreBoard.BackgroundImage = Nothing
-        frmMain.btnScoreBoard.Text = "Электронное" & vbCrLf & "табло"
+        frmMain.btnScoreBoard.Text = SCORE_BOARD
     End Sub
 
     Private Sub frmScore_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
