@@ -82,9 +82,9 @@ Partial Public Class frmMain
     Private Sub chkWaitingTimeR_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkWaitingTimeR.CheckedChanged
         WaitingTimeCheckedChanged(miWaitingSecondsR, chkWaitingTimeR, frmScore.lblWaitingTimeR, tmrWaitingR)
     End Sub
-    Private Sub txtNameL_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNameL.TextChanged, txtNameR.TextChanged
+    Private Sub txtName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNameL.TextChanged, txtNameR.TextChanged
         frmScore.lblNameL.Text = txtNameL.Text : frmScore.lblNameR.Text = txtNameR.Text
-    End Sub 'txtNameL_TextChanged
+    End Sub 'txtName_TextChanged
     Private Sub lblHistory_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblHistoryL.TextChanged, lblHistoryR.TextChanged
         frmScore.lblHistoryL.Text = lblHistoryL.Text : frmScore.lblHistoryR.Text = lblHistoryR.Text
     End Sub
@@ -353,8 +353,7 @@ Partial Public Class frmMain
     ''' min 30 s gives 150.
     ''' </summary>
     Private Sub ShowTime(ByRef iSeconds As Integer, Optional ByVal bTick As Boolean = False)
-        Dim bOpen As Boolean = False, bBlink As Boolean
-        Dim bClose As Boolean = False : bBlink = False
+        Dim bOpen As Boolean = False, bClose As Boolean = False, bBlink As Boolean = False
         Dim sTime As String
 
         If iSeconds = 0 Then

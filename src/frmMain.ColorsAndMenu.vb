@@ -7,14 +7,12 @@ Partial Public Class frmMain
     ''' btnForeColor buttons. Set those first, then call this.
     ''' </summary>
     Public Sub ScoreColor()
-        Dim BackL, BackR As Color
         Dim BackT As Color = btnBackColorT.BackColor
-        BackL = btnBackColorL.BackColor
-        BackR = btnBackColorR.BackColor
-        Dim ForeT, ForeL, ForeR As Color
-        ForeT = btnForeColorT.ForeColor
-        ForeL = btnForeColorL.ForeColor
-        ForeR = btnForeColorR.ForeColor
+        Dim BackL As Color = btnBackColorL.BackColor
+        Dim BackR As Color = btnBackColorR.BackColor
+        Dim ForeT As Color = btnForeColorT.ForeColor
+        Dim ForeL As Color = btnForeColorL.ForeColor
+        Dim ForeR As Color = btnForeColorR.ForeColor
         ' Each foreground sample button takes the background of its own area, so it shows the
         ' chosen text colour on the real backdrop.
         btnForeColorT.BackColor = BackT

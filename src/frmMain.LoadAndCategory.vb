@@ -87,7 +87,7 @@ Partial Public Class frmMain
         TopText()
     End Sub
 
-    Private Sub nudTatamiL_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudNumberTatamiL.ValueChanged, nudNumberTatamiR.ValueChanged
+    Private Sub nudNumberTatami_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudNumberTatamiL.ValueChanged, nudNumberTatamiR.ValueChanged
         Dim oNud As NumericUpDown = DirectCast(sender, NumericUpDown)
         Select Case True
             Case oNud Is nudNumberTatamiL
